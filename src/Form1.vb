@@ -432,7 +432,7 @@ Public Class Form1
         Dim c3 As Char
         c1 = Val(DCDC2_ComboBox.SelectedIndex)
         ' Same index-to-code offset as DCDC1_BUT_Click; DataReceived reverses it.
-        If (c1 < &H10) Then
+        If (c1 < &HF) Then
             c1 = c1 + 1
         Else
             c1 = c1 + 2
@@ -449,7 +449,7 @@ Public Class Form1
         Dim c3 As Char
         c1 = Val(DCDC3_ComboBox.SelectedIndex)
         ' Same index-to-code offset as DCDC1_BUT_Click; DataReceived reverses it.
-        If (c1 < &H10) Then
+        If (c1 < &HF) Then
             c1 = c1 + 1
         Else
             c1 = c1 + 2
@@ -522,10 +522,10 @@ Public Class Form1
         Dim c2 As Char
         Dim c3 As Char
         c1 = Val(DCDC1_ComboBox.SelectedIndex)
-        ' Turns the list index into the board code. Indexes 0-15 go out as 0x01-0x10 and 16-23 as
-        ' 0x12-0x19, so 0x00 and 0x11 are never sent. Example: 1.65V is index 16, which becomes 18
-        ' and is sent as "W0312".
-        If (c1 < &H10) Then
+        ' Turns the list index into the board code. Indexes 0-14 go out as 0x01-0x0F and 15-23 as
+        ' 0x11-0x19, so 0x00 and 0x10 (1.55V, not in the list) are never sent. Example: 1.65V is
+        ' index 16, which becomes 18 and is sent as "W0312".
+        If (c1 < &HF) Then
             c1 = c1 + 1
         Else
             c1 = c1 + 2

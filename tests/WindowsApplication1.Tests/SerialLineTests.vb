@@ -133,6 +133,21 @@ Public Class SerialLineTests
     End Sub
 
     <Fact>
+    Public Sub DcDcAt160VIsCode11AndReadsBackAs160VAnd150VStaysCode0F()
+        OpenPort()
+        List("DCDC1").SelectedItem = "1.60V"
+        Press("VOLTAGE_TAB", "DCDC1_BUT")
+        WaitFor(Function() board.Registers(3) = &H11)
+        List("DCDC2").SelectedItem = "1.50V"
+        Press("VOLTAGE_TAB", "DCDC2_BUT")
+        WaitFor(Function() board.Registers(6) = &HF)
+        List("DCDC1").SelectedIndex = 0
+        Press("SETUP_TAB", "Open_Port_BT")
+        WaitFor(Function() CStr(List("DCDC1").SelectedItem) = "1.60V")
+        Assert.Equal("1.50V", List("DCDC2").SelectedItem)
+    End Sub
+
+    <Fact>
     Public Sub WriteToFlashLeavesTheBoardsFlashHoldingTheVoltagesShown()
         OpenPort()
         List("DCDC2").SelectedIndex = 7
