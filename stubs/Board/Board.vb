@@ -20,20 +20,18 @@ Public Class Board
     End Sub
 
     ' Takes commands from the line until it closes.
-    Public Sub Serve(ByVal device As String)
-        Using line As New FileStream(device, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
-            Dim command As New StringBuilder
-            Dim b = line.ReadByte()
-            Do While b >= 0
-                If b = 13 Then
-                    Take(command.ToString(), line)
-                    command.Clear()
-                Else
-                    command.Append(ChrW(b))
-                End If
-                b = line.ReadByte()
-            Loop
-        End Using
+    Public Sub Serve(ByVal line As Stream)
+        Dim command As New StringBuilder
+        Dim b = line.ReadByte()
+        Do While b >= 0
+            If b = 13 Then
+                Take(command.ToString(), line)
+                command.Clear()
+            Else
+                command.Append(ChrW(b))
+            End If
+            b = line.ReadByte()
+        Loop
     End Sub
 
     Private Sub Take(ByVal command As String, ByVal line As Stream)
@@ -74,7 +72,7 @@ Module Program
     ' Arguments: the board's end of the line, then its flash file.
     Sub Main(ByVal args() As String)
         Dim board As New Board(args(1))
-        board.Serve(args(0))
+        board.Serve(New FileStream(args(0), FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1))
     End Sub
 
 End Module

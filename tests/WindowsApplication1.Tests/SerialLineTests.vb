@@ -20,12 +20,14 @@ Public Class SerialLineTests
     Private WithEvents boxCloser As New System.Windows.Forms.Timer With {.Interval = 50}
 
     Public Sub New()
-        line = Process.Start("socat", "pty,raw,echo=0,link=" & FormEnd & " pty,raw,echo=0,link=" & folder & "/board")
-        WaitFor(Function() File.Exists(FormEnd) AndAlso File.Exists(folder & "/board"))
+        ' What the form wrote before socat started passing data on was seen to be lost; so wait for that.
+        line = Process.Start("socat", "-d -d -lf " & folder & "/log pty,raw,echo=0,link=" & FormEnd & " pty,raw,echo=0,link=" & folder & "/board")
+        WaitFor(Function() File.Exists(folder & "/log") AndAlso File.ReadAllText(folder & "/log").Contains("starting data transfer loop"))
         board = New Stubs.Board(flashFile)
+        Dim boardEnd As New FileStream(folder & "/board", FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
         Dim serving As New Thread(Sub()
                                       Try
-                                          board.Serve(folder & "/board")
+                                          board.Serve(boardEnd)
                                       Catch ex As IOException
                                       End Try
                                   End Sub)
