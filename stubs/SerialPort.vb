@@ -26,7 +26,10 @@ Namespace Global.System.IO.Ports
         Public Property StopBits As StopBits = StopBits.One
         Public Property ReceivedBytesThreshold As Integer = 1
 
-        Private device As FileStream
+        ' The reading thread and Write each have a stream of their own: Mono's FileStream, shared
+        ' between the two threads, was seen to send a write twice or lose it.
+        Private reading As FileStream
+        Private writing As FileStream
         Private ReadOnly received As New StringBuilder
 
         Public Sub New()
@@ -38,12 +41,13 @@ Namespace Global.System.IO.Ports
 
         Public ReadOnly Property IsOpen As Boolean
             Get
-                Return device IsNot Nothing
+                Return writing IsNot Nothing
             End Get
         End Property
 
         Public Sub Open()
-            device = New FileStream(PortName, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
+            reading = New FileStream(PortName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1)
+            writing = New FileStream(PortName, FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 1)
             Dim reader As New Thread(AddressOf Receive)
             reader.IsBackground = True
             reader.Start()
@@ -51,8 +55,8 @@ Namespace Global.System.IO.Ports
 
         Public Sub Write(ByVal text As String)
             Dim bytes = Encoding.ASCII.GetBytes(text)
-            device.Write(bytes, 0, bytes.Length)
-            device.Flush()
+            writing.Write(bytes, 0, bytes.Length)
+            writing.Flush()
         End Sub
 
         Public Function ReadExisting() As String
@@ -75,7 +79,7 @@ Namespace Global.System.IO.Ports
             Dim count As Integer
             Do
                 Try
-                    count = device.Read(buffer, 0, buffer.Length)
+                    count = reading.Read(buffer, 0, buffer.Length)
                 Catch ex As IOException
                     Return
                 End Try

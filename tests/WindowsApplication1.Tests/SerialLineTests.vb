@@ -20,9 +20,9 @@ Public Class SerialLineTests
     Private WithEvents boxCloser As New System.Windows.Forms.Timer With {.Interval = 50}
 
     Public Sub New()
-        ' What the form wrote before socat started passing data on was seen to be lost; so wait for that.
-        line = Process.Start("socat", "-d -d -lf " & folder & "/log pty,raw,echo=0,link=" & FormEnd & " pty,raw,echo=0,link=" & folder & "/board")
-        WaitFor(Function() File.Exists(folder & "/log") AndAlso File.ReadAllText(folder & "/log").Contains("starting data transfer loop"))
+        Display.Settle()
+        line = Process.Start("socat", "pty,raw,echo=0,link=" & FormEnd & " pty,raw,echo=0,link=" & folder & "/board")
+        WaitFor(Function() File.Exists(FormEnd) AndAlso File.Exists(folder & "/board"))
         board = New Stubs.Board(flashFile)
         Dim boardEnd As New FileStream(folder & "/board", FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
         Dim serving As New Thread(Sub()
@@ -62,11 +62,12 @@ Public Class SerialLineTests
         Return Find(Of ComboBox)(name & "_ComboBox")
     End Function
 
+    ' Pumps no messages: DataReceived changes the controls from the port's thread, and Mono was seen
+    ' to crash when the form's thread drew them at the same time.
     Private Shared Sub WaitFor(ByVal condition As Func(Of Boolean))
         Dim deadline = DateTime.Now.AddSeconds(10)
         Do Until condition()
             Assert.True(DateTime.Now < deadline, "timed out")
-            Application.DoEvents()
             Thread.Sleep(10)
         Loop
     End Sub
@@ -76,13 +77,18 @@ Public Class SerialLineTests
         Find(Of Button)(button).PerformClick()
     End Sub
 
-    ' Selects the line in the SETUP list and presses Open Port, then waits until the reply has
-    ' reached the last delay label (the board's last register is set to 255 for that).
     Private Sub OpenPort()
-        board.Registers(&H21) = 255
         Find(Of ComboBox)("OpenSerialPort_ComboBox").SelectedItem = FormEnd
+        ReadBoard()
+    End Sub
+
+    ' Presses Open Port and waits until DataReceived has set the last delay label, its last step;
+    ' the board's last register turns from 0 to 255 or back, so that each read shows there.
+    Private Sub ReadBoard()
+        board.Registers(&H21) = If(board.Registers(&H21) = 0, CByte(255), CByte(0))
+        Dim shown = If(board.Registers(&H21) = 0, "0.75mSec", "26.25mSec")
         Press("SETUP_TAB", "Open_Port_BT")
-        WaitFor(Function() Find(Of Label)("Delay_Value_7_Lbl").Text = "26.25mSec")
+        WaitFor(Function() Find(Of Label)("Delay_Value_7_Lbl").Text = shown)
     End Sub
 
     ' Waits until the board has saved its flash file, then returns what it holds.
@@ -118,8 +124,8 @@ Public Class SerialLineTests
         Assert.True({"DCDC1_BUT", "LDO5_BUT", "FLASH_V_BUT", "Write_ORDER_FLASH_BUT"}.All(Function(n) Find(Of Button)(n).Enabled))
 
         board.Registers(3) = &H5
-        Press("SETUP_TAB", "Open_Port_BT")
-        WaitFor(Function() List("DCDC1").SelectedIndex = 4)
+        ReadBoard()
+        Assert.Equal(4, List("DCDC1").SelectedIndex)
     End Sub
 
     <Fact>
@@ -144,8 +150,8 @@ Public Class SerialLineTests
         Press("VOLTAGE_TAB", "DCDC2_BUT")
         WaitFor(Function() board.Registers(6) = &HF)
         List("DCDC1").SelectedIndex = 0
-        Press("SETUP_TAB", "Open_Port_BT")
-        WaitFor(Function() CStr(List("DCDC1").SelectedItem) = "1.60V")
+        ReadBoard()
+        Assert.Equal("1.60V", List("DCDC1").SelectedItem)
         Assert.Equal("1.50V", List("DCDC2").SelectedItem)
     End Sub
 

@@ -7,6 +7,10 @@ Imports Xunit
 
 Public Class StartTests
 
+    Public Sub New()
+        Display.Settle()
+    End Sub
+
     <Fact>
     Public Sub MainWindowOpensWithItsFourTabsAndTheInfoText()
         Using form As New Form1
