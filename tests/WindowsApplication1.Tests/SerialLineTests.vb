@@ -11,6 +11,7 @@ Public Class SerialLineTests
     Implements IDisposable
 
     Private Const FormEnd As String = "/dev/ttyUSB9"
+    Private Shared ReadOnly slots As String() = {"FIRST", "SECOND", "THIRD", "FORTH", "FIFTH", "SIXTH", "SEVENTH", "EIGHTH"}
     Private ReadOnly folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
     Private ReadOnly flashFile As String = Path.Combine(folder, "flash")
     Private ReadOnly line As Process
@@ -117,7 +118,6 @@ Public Class SerialLineTests
         OpenPort()
         Assert.Equal({0, 14, 23}, {"DCDC1", "DCDC2", "DCDC3"}.Select(Function(n) List(n).SelectedIndex))
         Assert.Equal({12, 3, 14, 7, 11}, {"LDO1", "LDO2", "LDO3", "LDO4", "LDO5"}.Select(Function(n) List(n).SelectedIndex))
-        Dim slots = {"FIRST", "SECOND", "THIRD", "FORTH", "FIFTH", "SIXTH", "SEVENTH", "EIGHTH"}
         Assert.Equal({"LDO 5", "LDO 4", "LDO 3", "LDO 2", "LDO 1", "DC/DC 3", "DC/DC 2", "DC/DC 1"}, slots.Select(Function(n) CStr(List(n & "_ORDER").SelectedItem)))
         Assert.Equal({0, 10, 100, 200, 50, 20, 255}, Enumerable.Range(1, 7).Select(Function(i) Find(Of HScrollBar)("Delay_Scroll_" & i & "_HScB").Value))
         Assert.Equal({"0.75mSec", "1.75mSec", "10.75mSec", "20.75mSec", "5.75mSec", "2.75mSec", "26.25mSec"}, Enumerable.Range(1, 7).Select(Function(i) Find(Of Label)("Delay_Value_" & i & "_Lbl").Text))
@@ -161,15 +161,15 @@ Public Class SerialLineTests
         List("DCDC2").SelectedIndex = 7
         Press("VOLTAGE_TAB", "DCDC2_BUT")
         Press("VOLTAGE_TAB", "FLASH_V_BUT")
-        Assert.Equal(board.Digits(), Flash())
-        Assert.Equal("08", Flash().Substring(12, 2))
+        Dim saved = Flash()
+        Assert.Equal(board.Digits(), saved)
+        Assert.Equal("08", saved.Substring(12, 2))
         Assert.Equal({"Write FLASH message was sent"}, messages)
     End Sub
 
     <Fact>
     Public Sub SequencingWriteLeavesTheBoardsFlashHoldingTheOrderAndDelaysShown()
         OpenPort()
-        Dim slots = {"FIRST", "SECOND", "THIRD", "FORTH", "FIFTH", "SIXTH", "SEVENTH", "EIGHTH"}
         For i = 0 To 7
             List(slots(i) & "_ORDER").SelectedIndex = (i + 3) Mod 8
         Next
