@@ -28,9 +28,6 @@ Public Class Form1
         LDO5_BUT.Enabled = False
         FLASH_V_BUT.Enabled = False
         Write_ORDER_FLASH_BUT.Enabled = False
-        ' DataReceived sets list and label values from the serial-port thread; this turns off the
-        ' cross-thread check that would otherwise throw there.
-        CheckForIllegalCrossThreadCalls = False
     End Sub
 
     Private Sub Open_Port_BT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Open_Port_BT.Click
@@ -45,14 +42,20 @@ Public Class Form1
                 .DataBits = 8
                 .StopBits = IO.Ports.StopBits.One
             End With
-            serialPort.Open()
+            ' A port that is busy or has gone away is reported, and the buttons stay disabled.
+            Try
+                serialPort.Open()
+            Catch ex As Exception
+                MsgBox(ex.ToString)
+                Exit Sub
+            End Try
         End If
         ' Drops stale bytes so the reply to R starts at position 0. DataReceived reads every field
         ' at a fixed offset, so leftover bytes would shift all of them.
         serialPort.DiscardInBuffer()
-        ' DataReceived is raised once 65 bytes are waiting. The parser reads up to position 67, so
-        ' ReadExisting must return at least 68 characters.
-        serialPort.ReceivedBytesThreshold = 65
+        ' DataReceived is raised once 68 bytes are waiting, as many as the parser reads (positions
+        ' 0-67), so a reply that arrives in pieces is read only when it is whole.
+        serialPort.ReceivedBytesThreshold = 68
         serialPort.Write("R" & vbCr)
 
         '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''' Start receiving data
@@ -80,11 +83,16 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Runs on a serial-port thread, not the UI thread. It reads each setting from a fixed
-    ''' character position of the reply to R, and Substring throws if the reply is shorter than the
-    ''' position it reads.
+    ''' Raised on a serial-port thread; it runs itself again on the form's thread, which alone
+    ''' changes the controls. It reads each setting from a fixed character position of the reply
+    ''' to R, and Substring throws if the reply is shorter than the position it reads.
     ''' </summary>
     Private Sub DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles serialPort.DataReceived
+
+        If Me.InvokeRequired Then
+            Me.Invoke(New SerialDataReceivedEventHandler(AddressOf DataReceived), sender, e)
+            Exit Sub
+        End If
 
         Dim Serial_Data As String
         Dim a As Byte
@@ -659,7 +667,7 @@ Public Class Form1
     Private Sub VOLTAGES_Read_But_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         serialPort.DiscardInBuffer()
-        serialPort.ReceivedBytesThreshold = 65
+        serialPort.ReceivedBytesThreshold = 68
         serialPort.Write("R" & vbCr)
 
         '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''' Start receiving data         

@@ -14,10 +14,12 @@ Namespace Global.System.IO.Ports
         Inherits EventArgs
     End Class
 
+    Public Delegate Sub SerialDataReceivedEventHandler(ByVal sender As Object, ByVal e As SerialDataReceivedEventArgs)
+
     Public Class SerialPort
         Inherits Component
 
-        Public Event DataReceived(ByVal sender As Object, ByVal e As SerialDataReceivedEventArgs)
+        Public Event DataReceived As SerialDataReceivedEventHandler
 
         Public Property PortName As String = "COM1"
         Public Property BaudRate As Integer = 9600

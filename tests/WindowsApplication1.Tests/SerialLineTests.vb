@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Reflection
+Imports System.Text
 Imports System.Threading
 Imports System.Windows.Forms
 Imports Xunit
@@ -63,12 +64,12 @@ Public Class SerialLineTests
         Return Find(Of ComboBox)(name & "_ComboBox")
     End Function
 
-    ' Pumps no messages: DataReceived changes the controls from the port's thread, and Mono was seen
-    ' to crash when the form's thread drew them at the same time.
+    ' Pumps the form's messages meanwhile, as the program's own loop does.
     Private Shared Sub WaitFor(ByVal condition As Func(Of Boolean))
         Dim deadline = DateTime.Now.AddSeconds(10)
         Do Until condition()
             Assert.True(DateTime.Now < deadline, "timed out")
+            Application.DoEvents()
             Thread.Sleep(10)
         Loop
     End Sub
@@ -115,6 +116,8 @@ Public Class SerialLineTests
         Array.Copy(New Byte() {&H3C, &H7E, &HB}, 0, board.Registers, &HD, 3)
         Array.Copy(New Byte() {8, 7, 6, 5, 4, 3, 2, 1, 0, 10, 100, 200, 50, 20}, 0, board.Registers, &H13, 14)
         Assert.False(Find(Of Button)("DCDC1_BUT").Enabled)
+        Dim threads As New List(Of Integer)
+        AddHandler List("DCDC1").SelectedIndexChanged, Sub() threads.Add(Thread.CurrentThread.ManagedThreadId)
         OpenPort()
         Assert.Equal({0, 14, 23}, {"DCDC1", "DCDC2", "DCDC3"}.Select(Function(n) List(n).SelectedIndex))
         Assert.Equal({12, 3, 14, 7, 11}, {"LDO1", "LDO2", "LDO3", "LDO4", "LDO5"}.Select(Function(n) List(n).SelectedIndex))
@@ -126,6 +129,36 @@ Public Class SerialLineTests
         board.Registers(3) = &H5
         ReadBoard()
         Assert.Equal(4, List("DCDC1").SelectedIndex)
+        Assert.Equal({Thread.CurrentThread.ManagedThreadId, Thread.CurrentThread.ManagedThreadId}, threads)
+    End Sub
+
+    ' The board's reply as a serial line may hand it on: 66 characters, then the rest.
+    <Fact>
+    Public Sub AReplyInTwoPiecesIsReadWhenWhole()
+        OpenPort()
+        board.Registers(9) = &H12
+        board.Registers(&H21) = 100
+        Dim reply = Encoding.ASCII.GetBytes(board.Digits() & vbCr)
+        Using boardEnd As New FileStream(folder & "/board", FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 1)
+            boardEnd.Write(reply, 0, 66)
+            Thread.Sleep(300)
+            boardEnd.Write(reply, 66, 3)
+        End Using
+        WaitFor(Function() Find(Of Label)("Delay_Value_7_Lbl").Text = "10.75mSec")
+        Assert.Equal(16, List("DCDC3").SelectedIndex)
+    End Sub
+
+    ' A port in the list that has since gone: Open Port shows why and leaves the buttons off, and a
+    ' port that is there still opens after it.
+    <Fact>
+    Public Sub OpenPortOnAPortThatHasGoneShowsTheErrorAndAPresentOneStillOpens()
+        Dim ports = Find(Of ComboBox)("OpenSerialPort_ComboBox")
+        ports.Items.Add("/dev/ttyUSB8")
+        ports.SelectedItem = "/dev/ttyUSB8"
+        Press("SETUP_TAB", "Open_Port_BT")
+        Assert.Contains("/dev/ttyUSB8", Assert.Single(messages))
+        Assert.False(Find(Of Button)("DCDC1_BUT").Enabled)
+        OpenPort()
     End Sub
 
     <Fact>
