@@ -438,7 +438,7 @@ Public Class Form1
         Dim c1 As Byte
         Dim c2 As Char
         Dim c3 As Char
-        c1 = Val(DCDC2_ComboBox.SelectedIndex)
+        c1 = DCDC2_ComboBox.SelectedIndex
         ' Same index-to-code offset as DCDC1_BUT_Click; DataReceived reverses it.
         If (c1 < &HF) Then
             c1 = c1 + 1
@@ -455,7 +455,7 @@ Public Class Form1
         Dim c1 As Byte
         Dim c2 As Char
         Dim c3 As Char
-        c1 = Val(DCDC3_ComboBox.SelectedIndex)
+        c1 = DCDC3_ComboBox.SelectedIndex
         ' Same index-to-code offset as DCDC1_BUT_Click; DataReceived reverses it.
         If (c1 < &HF) Then
             c1 = c1 + 1
@@ -475,9 +475,9 @@ Public Class Form1
         ' LDO 1 and LDO 2 travel in one command, LDO 2 as the high digit and LDO 1 as the low one.
         ' This button therefore also rewrites LDO 2 with whatever its list currently shows.
         ' Example: LDO 2 at 3.30V (15) and LDO 1 at 1.80V (0) send "W0DF0".
-        c1 = Val(LDO2_ComboBox.SelectedIndex)
+        c1 = LDO2_ComboBox.SelectedIndex
         c2 = Hex(c1)
-        c1 = Val(LDO1_ComboBox.SelectedIndex)
+        c1 = LDO1_ComboBox.SelectedIndex
         c3 = Hex(c1)
         serialPort.Write("W0D" & c2 & c3 & vbCr)
     End Sub
@@ -487,9 +487,9 @@ Public Class Form1
         Dim c2 As Char
         Dim c3 As Char
         ' Sends exactly the same command as LDO1_BUT_Click.
-        c1 = Val(LDO2_ComboBox.SelectedIndex)
+        c1 = LDO2_ComboBox.SelectedIndex
         c2 = Hex(c1)
-        c1 = Val(LDO1_ComboBox.SelectedIndex)
+        c1 = LDO1_ComboBox.SelectedIndex
         c3 = Hex(c1)
         serialPort.Write("W0D" & c2 & c3 & vbCr)
     End Sub
@@ -499,9 +499,9 @@ Public Class Form1
         Dim c2 As Char
         Dim c3 As Char
         ' Same pairing as W0D: LDO 4 is the high digit and LDO 3 the low digit.
-        c1 = Val(LDO4_ComboBox.SelectedIndex)
+        c1 = LDO4_ComboBox.SelectedIndex
         c2 = Hex(c1)
-        c1 = Val(LDO3_ComboBox.SelectedIndex)
+        c1 = LDO3_ComboBox.SelectedIndex
         c3 = Hex(c1)
         serialPort.Write("W0E" & c2 & c3 & vbCr)
     End Sub
@@ -510,9 +510,9 @@ Public Class Form1
         Dim c1 As Byte
         Dim c2 As Char
         Dim c3 As Char
-        c1 = Val(LDO4_ComboBox.SelectedIndex)
+        c1 = LDO4_ComboBox.SelectedIndex
         c2 = Hex(c1)
-        c1 = Val(LDO3_ComboBox.SelectedIndex)
+        c1 = LDO3_ComboBox.SelectedIndex
         c3 = Hex(c1)
         serialPort.Write("W0E" & c2 & c3 & vbCr)
     End Sub
@@ -520,7 +520,7 @@ Public Class Form1
     Private Sub LDO5_BUT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LDO5_BUT.Click
         Dim c1 As Byte
         Dim c2 As Char
-        c1 = Val(LDO5_ComboBox.SelectedIndex)
+        c1 = LDO5_ComboBox.SelectedIndex
         c2 = Hex(c1)
         serialPort.Write("W0F0" & c2 & vbCr)
     End Sub
@@ -529,7 +529,7 @@ Public Class Form1
         Dim c1 As Byte
         Dim c2 As Char
         Dim c3 As Char
-        c1 = Val(DCDC1_ComboBox.SelectedIndex)
+        c1 = DCDC1_ComboBox.SelectedIndex
         ' Turns the list index into the board code. Indexes 0-14 go out as 0x01-0x0F and 15-23 as
         ' 0x11-0x19, so 0x00 and 0x10 (1.55V, not in the list) are never sent. Example: 1.65V is
         ' index 16, which becomes 18 and is sent as "W0312".
@@ -568,44 +568,44 @@ Public Class Form1
         Dim c1, c2, c3, c4, c5, c6, c7, c8, c9, c10, c11, c12, c13, c14 As Char
         ' The list index plus one makes DC/DC 1 equal 1 and LDO 5 equal 8. Each value is written
         ' as a decimal digit after a literal "0", which reads the same as hex for 1-8.
-        Dim seqOrder1 As Byte = Val(FIRST_ORDER_ComboBox.SelectedIndex) + 1
-        Dim seqOrder2 As Byte = Val(SECOND_ORDER_ComboBox.SelectedIndex) + 1
-        Dim seqOrder3 As Byte = Val(THIRD_ORDER_ComboBox.SelectedIndex) + 1
-        Dim seqOrder4 As Byte = Val(FORTH_ORDER_ComboBox.SelectedIndex) + 1
-        Dim seqOrder5 As Byte = Val(FIFTH_ORDER_ComboBox.SelectedIndex) + 1
-        Dim seqOrder6 As Byte = Val(SIXTH_ORDER_ComboBox.SelectedIndex) + 1
-        Dim seqOrder7 As Byte = Val(SEVENTH_ORDER_ComboBox.SelectedIndex) + 1
-        Dim seqOrder8 As Byte = Val(EIGHTH_ORDER_ComboBox.SelectedIndex) + 1
+        Dim seqOrder1 As Byte = FIRST_ORDER_ComboBox.SelectedIndex + 1
+        Dim seqOrder2 As Byte = SECOND_ORDER_ComboBox.SelectedIndex + 1
+        Dim seqOrder3 As Byte = THIRD_ORDER_ComboBox.SelectedIndex + 1
+        Dim seqOrder4 As Byte = FORTH_ORDER_ComboBox.SelectedIndex + 1
+        Dim seqOrder5 As Byte = FIFTH_ORDER_ComboBox.SelectedIndex + 1
+        Dim seqOrder6 As Byte = SIXTH_ORDER_ComboBox.SelectedIndex + 1
+        Dim seqOrder7 As Byte = SEVENTH_ORDER_ComboBox.SelectedIndex + 1
+        Dim seqOrder8 As Byte = EIGHTH_ORDER_ComboBox.SelectedIndex + 1
         ' send data in the format of "O0102030405060708"<CR> to modify the sequence table
         serialPort.Write("O0" & seqOrder1 & "0" & seqOrder2 & "0" & seqOrder3 & "0" & seqOrder4 & "0" & seqOrder5 & "0" & seqOrder6 & "0" & seqOrder7 & "0" & seqOrder8 & vbCr)
         MsgBox("Modified SEQUENCE table")
 
         '' Delay 1
-        a = Val(Delay_Scroll_1_HScB.Value)
+        a = Delay_Scroll_1_HScB.Value
         c1 = Hex(a \ 16)
         c2 = Hex(a Mod 16)
         '' Delay 2
-        a = Val(Delay_Scroll_2_HScB.Value)
+        a = Delay_Scroll_2_HScB.Value
         c3 = Hex(a \ 16)
         c4 = Hex(a Mod 16)
         '' Delay 3
-        a = Val(Delay_Scroll_3_HScB.Value)
+        a = Delay_Scroll_3_HScB.Value
         c5 = Hex(a \ 16)
         c6 = Hex(a Mod 16)
         '' Delay 4
-        a = Val(Delay_Scroll_4_HScB.Value)
+        a = Delay_Scroll_4_HScB.Value
         c7 = Hex(a \ 16)
         c8 = Hex(a Mod 16)
         '' Delay 5
-        a = Val(Delay_Scroll_5_HScB.Value)
+        a = Delay_Scroll_5_HScB.Value
         c9 = Hex(a \ 16)
         c10 = Hex(a Mod 16)
         '' Delay 6
-        a = Val(Delay_Scroll_6_HScB.Value)
+        a = Delay_Scroll_6_HScB.Value
         c11 = Hex(a \ 16)
         c12 = Hex(a Mod 16)
         '' Delay 7
-        a = Val(Delay_Scroll_7_HScB.Value)
+        a = Delay_Scroll_7_HScB.Value
         c13 = Hex(a \ 16)
         c14 = Hex(a Mod 16)
 
