@@ -177,7 +177,7 @@ Public Class Form1
 
         DCDC3_ComboBox.SelectedIndex = a
 
-        '' LD0 1
+        '' LDO 1
         c = Asc(Serial_Data.Substring(27, 1))
         ' LDO 2 and LDO 1 share one byte in the reply. Position 26 is the high digit (LDO 2) and
         ' 27 the low digit (LDO 1), the same layout the W0D command sends. One hex digit gives
@@ -189,7 +189,7 @@ Public Class Form1
         End If
         LDO1_ComboBox.SelectedIndex = a
 
-        '' LD0 2
+        '' LDO 2
         c = Asc(Serial_Data.Substring(26, 1))
         If (c < 58) Then
             a = (c - 48)
@@ -198,7 +198,7 @@ Public Class Form1
         End If
         LDO2_ComboBox.SelectedIndex = a
 
-        '' LD0 3
+        '' LDO 3
         c = Asc(Serial_Data.Substring(29, 1))
         ' LDO 4 (position 28) and LDO 3 (29) likewise share the byte written by W0E.
         If (c < 58) Then
@@ -208,7 +208,7 @@ Public Class Form1
         End If
         LDO3_ComboBox.SelectedIndex = a
 
-        '' LD0 4
+        '' LDO 4
         c = Asc(Serial_Data.Substring(28, 1))
         If (c < 58) Then
             a = (c - 48)
@@ -217,7 +217,7 @@ Public Class Form1
         End If
         LDO4_ComboBox.SelectedIndex = a
 
-        '' LD0 5
+        '' LDO 5
         c = Asc(Serial_Data.Substring(31, 1))
         ' LDO 5 is the low digit of its byte; W0F always sends 0 as the high digit.
         If (c < 58) Then
